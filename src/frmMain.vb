@@ -70,7 +70,7 @@ Public Class frmMain
     End Sub
 
     Private Sub SitoWebToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SitoWebToolStripMenuItem.Click
-        Process.Start("http://www.renrario.org")
+        Process.Start("cmd", "/c start http://www.renrario.org")
     End Sub
 
     Private Sub ModalitàLetturaToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ModalitàLetturaToolStripMenuItem.Click
@@ -106,7 +106,8 @@ Public Class frmMain
                                                                                       "RMDIR /S /Q " & nomeF)
         ' The batch changes to the startup folder before RMDIR, so it does not run from inside the
         ' folder it removes.
-        cmd.StartInfo.FileName = Application.StartupPath & "\" & nomeF & "\" & "delete.bat"
+        cmd.StartInfo.FileName = "cmd"
+        cmd.StartInfo.Arguments = "/c delete.bat"
         cmd.StartInfo.WindowStyle = ProcessWindowStyle.Hidden
         cmd.StartInfo.UseShellExecute = True
         cmd.StartInfo.WorkingDirectory = Application.StartupPath & "\" & nomeF
@@ -211,7 +212,8 @@ Public Class frmMain
 
         File.WriteAllText(Application.StartupPath & "\" & nomeF & "\" & "create.bat", "cd " & Chr(34) & Application.StartupPath & "\" & nomeF & "\" & Chr(34) & vbNewLine & _
                                                                                             "makesis filename.pkg filename.sis" & vbNewLine & "echo done > finito.txt")
-        cmd.StartInfo.FileName = Application.StartupPath & "\" & nomeF & "\" & "create.bat"
+        cmd.StartInfo.FileName = "cmd"
+        cmd.StartInfo.Arguments = "/c create.bat"
         cmd.StartInfo.WindowStyle = ProcessWindowStyle.Hidden
         cmd.StartInfo.UseShellExecute = True
         cmd.StartInfo.WorkingDirectory = Application.StartupPath & "\" & nomeF

@@ -37,7 +37,8 @@ Public Class frmSign
         FileCopy(txtKey.Text, Application.StartupPath & "\" & nomeF & "\" & GetFileName(txtKey.Text))
         FileCopy(txtCer.Text, Application.StartupPath & "\" & nomeF & "\" & GetFileName(txtCer.Text))
 
-        pr.StartInfo.FileName = Application.StartupPath & "\" & nomeF & "\firma.bat"
+        pr.StartInfo.FileName = "cmd"
+        pr.StartInfo.Arguments = "/c firma.bat"
         pr.StartInfo.WindowStyle = ProcessWindowStyle.Hidden
         pr.StartInfo.UseShellExecute = True
         pr.StartInfo.WorkingDirectory = Application.StartupPath & "\" & nomeF

@@ -146,8 +146,8 @@ Module modFunctions
 
     Function GetFileName(ByVal FullPath As String) As String
         Dim nm As String
-        ' With no backslash, InStrRev gives 0 and the whole string is returned.
-        nm = Mid(FullPath, InStrRev(FullPath, "\") + 1)
+        ' With no directory separator, InStrRev gives 0 and the whole string is returned.
+        nm = Mid(FullPath, InStrRev(FullPath, IO.Path.DirectorySeparatorChar) + 1)
         Return nm
     End Function
 
@@ -221,7 +221,8 @@ Module modFunctions
         ' folder; RMDIR cannot remove the folder while it is the current directory.
         File.WriteAllText(Application.StartupPath & "\" & nomeF & "\delete.bat", "cd " & Chr(34) & Application.StartupPath & "\" & Chr(34) & vbCrLf & "RMDIR /S /Q " & nomeF)
 
-        appP.StartInfo.FileName = Application.StartupPath & "\" & nomeF & "\delete.bat"
+        appP.StartInfo.FileName = "cmd"
+        appP.StartInfo.Arguments = "/c delete.bat"
         appP.StartInfo.WindowStyle = ProcessWindowStyle.Hidden
         appP.StartInfo.UseShellExecute = True
         appP.StartInfo.WorkingDirectory = Application.StartupPath & "\" & nomeF
