@@ -124,6 +124,8 @@ Public Class frmMain
             ' Without default.ini the language form runs first, so linguaggio has a choice to
             ' load.
             frmLingua.ShowDialog() : Me.Hide()
+            ' The dialog closes this form; Mono ignores a Close while the form loads, so it is shown first.
+            Me.Show() : Me.Close() : Exit Sub
         End If
 
         linguaggio()
