@@ -1,5 +1,4 @@
 Imports System.Collections.Concurrent
-Imports System.Linq
 Imports System.Reflection
 Imports System.Threading
 
