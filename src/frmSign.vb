@@ -37,6 +37,8 @@ Public Class frmSign
         FileCopy(txtKey.Text, Application.StartupPath & "\" & nomeF & "\" & GetFileName(txtKey.Text))
         FileCopy(txtCer.Text, Application.StartupPath & "\" & nomeF & "\" & GetFileName(txtCer.Text))
 
+        ' A retry after a failure finds the last run's done.txt, so it goes first.
+        File.Delete(Application.StartupPath & "\" & nomeF & "\done.txt")
         pr.StartInfo.FileName = "cmd"
         pr.StartInfo.Arguments = "/c firma.bat"
         pr.StartInfo.WindowStyle = ProcessWindowStyle.Hidden
