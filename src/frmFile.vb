@@ -19,17 +19,15 @@ Public Class frmFile
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         cdOpen.Filter = listLang.Items(59) & "(*.*)|*.*"
-        cdOpen.ShowDialog()
-        ' None when cancelled, one goes to the single-file editor through nomeFiles, and several
-        ' go to the multi-file form through arrFiles.
+        If cdOpen.ShowDialog() <> DialogResult.OK Then Exit Sub
+        ' A cancel leaves on the line above. One file goes to the single-file editor through nomeFiles, and
+        ' several go to the multi-file form through arrFiles.
         Select Case cdOpen.FileNames.Length
             Case 0
 
             Case 1
                 nomeFiles = cdOpen.FileName
-                ' Clearing FileName matters because a cancelled dialog keeps the last name. A
-                ' later cancel would then report one file and reopen the edit form instead of
-                ' falling into Case 0.
+                ' Cleared so that the next dialog does not offer the last name.
                 cdOpen.FileName = ""
                 Me.Hide()
                 frmMod.Show()
@@ -71,10 +69,10 @@ Public Class frmFile
         On Error GoTo L0
         indice = listFiles.SelectedIndex
         modif = True
-        ' An entry reads "path - name, more". For example, "C:\a.txt - a, b" gives fullTestoMod
-        ' from "C:\a.txt" and testoMod from "a". An entry without "-", or no selection, jumps to
-        ' L0, but indice and modif stay changed.
-        tmpVal = Split(listFiles.Items(indice), "-")
+        ' An entry reads "path" - "name", more. For example, "C:\a-b.txt" - "a", FF gives
+        ' fullTestoMod from "C:\a-b.txt" and testoMod from "a". An entry without a closing quote
+        ' before " -", or no selection, jumps to L0, but indice and modif stay changed.
+        tmpVal = Split(listFiles.Items(indice), Chr(34) & " -")
         tmpPart = Split(Trim(tmpVal(1)), ",")
         testoMod = InApici(tmpPart(0))
         fullTestoMod = InApici(Trim(tmpVal(0)))
@@ -91,7 +89,7 @@ L0:
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         cdFolder.ShowNewFolderButton = False
-        cdFolder.ShowDialog()
+        If cdFolder.ShowDialog() <> DialogResult.OK Then Exit Sub
         If Len(cdFolder.SelectedPath) <> 0 Then
             lblNotify.Text = listLang.Items(60)
             ' Disabled during the scan so no other button runs meanwhile.

@@ -222,9 +222,10 @@ Public Class frmMain
         cmd.Start()
 
         ' Waits until create.bat writes finito.txt. The batch writes it after makesis returns,
-        ' whether or not the build worked, and DoEvents keeps the window painting meanwhile.
+        ' whether or not the build worked, and DoEvents keeps the window painting meanwhile. A
+        ' batch that could not be written or run ends the wait when cmd ends.
         Do Until termineCmd = True
-            If File.Exists(Application.StartupPath & "\" & nomeF & "\" & "finito.txt") Then
+            If File.Exists(Application.StartupPath & "\" & nomeF & "\" & "finito.txt") Or cmd.HasExited Then
                 termineCmd = True
                 Exit Do
             End If

@@ -52,14 +52,14 @@ Public Class frmMod
 
     Private Sub txtName_TextChanged(sender As System.Object, e As System.EventArgs) Handles txtName.TextChanged
         If modif Then
-            If Len(txtName.Text) = 0 Then
+            If Len(txtName.Text) = 0 Or Strings.Right(txtName.Text, 1) = "\" Then
                 lblNome.Text = lblDrive.Text & txtName.Text & Strings.Right(testoMod, Len(testoMod) - 3)
             Else
-                ' The folder is joined with "\" only when one is typed.
+                ' The folder is joined with "\" only when one is typed that does not end in "\".
                 lblNome.Text = lblDrive.Text & txtName.Text & "\" & Strings.Right(testoMod, Len(testoMod) - 3)
             End If
         Else
-            If Len(txtName.Text) = 0 Then
+            If Len(txtName.Text) = 0 Or Strings.Right(txtName.Text, 1) = "\" Then
                 lblNome.Text = lblDrive.Text & txtName.Text & GetFileName(nomeFiles)
             Else
                 lblNome.Text = lblDrive.Text & txtName.Text & "\" & GetFileName(nomeFiles)

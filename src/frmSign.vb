@@ -23,15 +23,15 @@ Public Class frmSign
 
         'la firma del file
         If Len(txtPass.Text) = 0 Then
-            ' Only bare file names are passed because the key and certificate are copied into this
-            ' folder below, and the batch changes to it first.
-            File.WriteAllText(Application.StartupPath & "\" & nomeF & "\firma.bat", "cd """ & Application.StartupPath & "\" & nomeF & """" & vbCrLf & "signsis filename.sis filename.sisx " & GetFileName(txtCer.Text) & " " & GetFileName(txtKey.Text) & vbCrLf & "echo finito > done.txt")
+            ' Only bare file names are passed, quoted, because the key and certificate are copied
+            ' into this folder below, and the batch changes to it first.
+            File.WriteAllText(Application.StartupPath & "\" & nomeF & "\firma.bat", "cd """ & Application.StartupPath & "\" & nomeF & """" & vbCrLf & "signsis filename.sis filename.sisx """ & GetFileName(txtCer.Text) & """ """ & GetFileName(txtKey.Text) & """" & vbCrLf & "echo finito > done.txt")
         Else
             ' The password reaches the batch through this inherited environment variable and is
             ' expanded only at run time with delayed expansion, so it is never written into
             ' firma.bat.
             Environment.SetEnvironmentVariable("SIGNSIS_PASS", txtPass.Text)
-            File.WriteAllText(Application.StartupPath & "\" & nomeF & "\firma.bat", "cd """ & Application.StartupPath & "\" & nomeF & """" & vbCrLf & "setlocal EnableDelayedExpansion" & vbCrLf & "signsis filename.sis filename.sisx " & GetFileName(txtCer.Text) & " " & GetFileName(txtKey.Text) & " ""!SIGNSIS_PASS!""" & vbCrLf & "echo finito > done.txt")
+            File.WriteAllText(Application.StartupPath & "\" & nomeF & "\firma.bat", "cd """ & Application.StartupPath & "\" & nomeF & """" & vbCrLf & "setlocal EnableDelayedExpansion" & vbCrLf & "signsis filename.sis filename.sisx """ & GetFileName(txtCer.Text) & """ """ & GetFileName(txtKey.Text) & """ ""!SIGNSIS_PASS!""" & vbCrLf & "echo finito > done.txt")
         End If
 
         FileCopy(txtKey.Text, Application.StartupPath & "\" & nomeF & "\" & GetFileName(txtKey.Text))

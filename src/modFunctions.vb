@@ -228,10 +228,10 @@ Module modFunctions
         appP.StartInfo.WorkingDirectory = Application.StartupPath & "\" & nomeF
 
         appP.Start()
-        ' This loop ends only once the folder no longer exists, and DoEvents keeps the window
-        ' responsive meanwhile. The main window is re-enabled only after this.
+        ' This loop ends once the folder no longer exists, or delete.bat has ended without
+        ' removing it, and DoEvents keeps the window responsive meanwhile. The main window is re-enabled only after this.
         Do
-            If Not Directory.Exists(Application.StartupPath & "\" & nomeF) Then Exit Do
+            If Not Directory.Exists(Application.StartupPath & "\" & nomeF) Or appP.HasExited Then Exit Do
             Application.DoEvents()
         Loop
 

@@ -27,7 +27,7 @@ Module modLingua
     End Sub
     Function leggiINI(ByVal FileName As String, ByVal DestList As ListBox) As Boolean
         Dim i As Integer 'variabile iterativa
-        Dim INIArry() As String = System.IO.File.ReadAllLines(FileName, System.Text.Encoding.UTF7) 'legge tutto il file INI
+        Dim INIArry() As String = System.IO.File.ReadAllLines(FileName, System.Text.Encoding.UTF8) 'legge tutto il file INI
         Dim parameter() As String 'array di parametri
         ' Starts at 1 to skip the header line, so line n of the file becomes item n-1.
         For i = 1 To INIArry.Length - 1 'per ogni riga del file, a parte l'intestazione [SETTINGS]

@@ -38,6 +38,15 @@ Public Class SisTests
                    Assert.Equal(Lang(47), Answered(3))
                    Assert.False(File.Exists(Path.Combine(folder, "failed.sis")))
                    Assert.False(File.Exists(Path.Combine(working, "filename.pkg")))
+
+                   ' A working folder that cannot be written to ends in the failure message too.
+                   Directory.Delete(WorkingFolder(), True)
+                   Forms.frmMain.txtPkg.Text = Pkg(a)
+                   Expect("Save", Path.Combine(folder, "lost.sis"))
+                   Expect("OK")
+                   Forms.frmMain.CreaSISToolStripMenuItem.PerformClick()
+                   Assert.Equal(Lang(47), Answered(5))
+                   Assert.True(Forms.frmMain.Enabled)
                End Sub)
     End Sub
 
@@ -47,7 +56,7 @@ Public Class SisTests
                    Dim folder = NewFolder()
                    Dim a = Path.Combine(folder, "a.txt"), sisx = Path.Combine(folder, "signed.sisx")
                    File.WriteAllText(a, "payload")
-                   Dim openssl = Process.Start(New ProcessStartInfo("openssl", "req -x509 -newkey rsa:2048 -keyout my.key -out my.cer -subj /CN=Test -days 1 -passout pass:secret") With {.WorkingDirectory = folder, .UseShellExecute = False, .RedirectStandardError = True})
+                   Dim openssl = Process.Start(New ProcessStartInfo("openssl", "req -x509 -newkey rsa:2048 -keyout ""my key.key"" -out ""my cert.cer"" -subj /CN=Test -days 1 -passout pass:secret") With {.WorkingDirectory = folder, .UseShellExecute = False, .RedirectStandardError = True})
                    openssl.StandardError.ReadToEnd() : openssl.WaitForExit()
                    Forms.frmMain.RdEditionToolStripMenuItem.PerformClick()
                    Forms.frmMain.txtPkg.Text = Pkg(a)
@@ -59,8 +68,8 @@ Public Class SisTests
                    Dim sign = Forms.frmSign
                    Assert.True(sign.Visible)
                    sign.txtSISx.Text = sisx
-                   sign.txtKey.Text = Path.Combine(folder, "my.key")
-                   sign.txtCer.Text = Path.Combine(folder, "my.cer")
+                   sign.txtKey.Text = Path.Combine(folder, "my key.key")
+                   sign.txtCer.Text = Path.Combine(folder, "my cert.cer")
                    sign.txtPass.Text = "wrong"
                    Assert.True(WaitFor(Function() sign.cmdOK.Enabled))
                    Expect("OK")
@@ -73,7 +82,7 @@ Public Class SisTests
                    Expect("OK")
                    sign.cmdOK.PerformClick()
                    Assert.Equal(Lang(99), Answered.Last())
-                   Assert.StartsWith(File.ReadAllText(Path.Combine(folder, "out.sis")) & File.ReadAllText(Path.Combine(folder, "my.cer")), File.ReadAllText(sisx))
+                   Assert.StartsWith(File.ReadAllText(Path.Combine(folder, "out.sis")) & File.ReadAllText(Path.Combine(folder, "my cert.cer")), File.ReadAllText(sisx))
                    Assert.True(Forms.frmMain.Visible)
                    Forms.frmMain.NdEditionToolStripMenuItem.PerformClick()
                End Sub)

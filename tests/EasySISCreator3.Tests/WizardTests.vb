@@ -88,7 +88,7 @@ Public Class WizardTests
     <Fact>
     Sub FilesStepAddsSeveralFilesAndAFolderEditsAndDeletesEntries()
         Ui.Run(Sub()
-                   Dim folder = NewFolder()
+                   Dim folder = Path.Combine(NewFolder(), "my-files")
                    Directory.CreateDirectory(Path.Combine(folder, "sub"))
                    For Each name In {"a.txt", "b.txt", Path.Combine("sub", "c.txt")}
                        File.WriteAllText(Path.Combine(folder, name), name)
@@ -108,8 +108,18 @@ Public Class WizardTests
                    Forms.frmMods.cmdOK.PerformClick()
                    Assert.Equal({"""" & Path.Combine(folder, "a.txt") & """ - ""!:\data\a.txt"", FF",
                                  """" & Path.Combine(folder, "b.txt") & """ - ""!:\data\b.txt"", FF"}, files.Cast(Of String)())
+                   ' Cancelled dialogs open nothing, after a pick and after a folder whose drive form was closed.
+                   Expect("Cancel")
+                   Forms.frmFile.Button1.PerformClick()
+                   Assert.False(Forms.frmMod.Visible Or Forms.frmMods.Visible)
 
                    Forms.frmFile.cdFolder.SelectedPath = Path.Combine(folder, "sub")
+                   Expect("OK")
+                   Forms.frmFile.Button2.PerformClick()
+                   Forms.frmDrive.Close()
+                   Expect("Cancel")
+                   Forms.frmFile.Button2.PerformClick()
+                   Assert.False(Forms.frmDrive.Visible)
                    Expect("OK")
                    Forms.frmFile.Button2.PerformClick()
                    Forms.frmDrive.cmdE.PerformClick()
