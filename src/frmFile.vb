@@ -20,8 +20,8 @@ Public Class frmFile
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         cdOpen.Filter = listLang.Items(59) & "(*.*)|*.*"
         If cdOpen.ShowDialog() <> DialogResult.OK Then Exit Sub
-        ' A cancel leaves on the line above. One file goes to the single-file editor through nomeFiles, and
-        ' several go to the multi-file form through arrFiles.
+        ' A cancel leaves on the line above. One file goes to the single-file editor through
+        ' nomeFiles, and several go to the multi-file form through arrFiles.
         Select Case cdOpen.FileNames.Length
             Case 0
 
