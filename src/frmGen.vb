@@ -28,10 +28,10 @@ Public Class frmGen
         txtName.Text = Replace(Replace(listLang.Items(64), " ", "_"), ":", "")
         Button1.Text = listLang.Items(58)
 
-        ' With the Ndless template the vendor and logo fields are disabled and the UID default is
-        ' 0x00000000; otherwise they are enabled and it is 0xE0000000.
+        ' With the 2nd Edition template the vendor and logo fields are disabled and the UID
+        ' default is 0x00000000; otherwise they are enabled and it is 0xE0000000.
         If frmMain.NdEditionToolStripMenuItem.Checked = True Then
-            '-----------------Ndless template
+            '-----------------2nd Edition template
             Label7.Enabled = False
             Label8.Enabled = False
             Label9.Enabled = False
@@ -125,7 +125,7 @@ Public Class frmGen
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         If frmMain.NdEditionToolStripMenuItem.Checked = True Then
-            '//Template Ndless
+            '//Template 2nd Edition
             If Len(txtName.Text) = 0 Then
                 MsgBox(listLang.Items(77), MsgBoxStyle.Critical)
                 Exit Sub
@@ -150,7 +150,7 @@ Public Class frmGen
                 Exit Sub
             End If
         Else
-            '//Template TIOS
+            '//Template 3rd Edition
             If Len(txtName.Text) = 0 Then
                 MsgBox(listLang.Items(77), MsgBoxStyle.Critical)
                 Exit Sub
@@ -171,8 +171,8 @@ Public Class frmGen
                 MsgBox(listLang.Items(79), MsgBoxStyle.Critical)
                 Exit Sub
             End If
-            ' Only the TIOS template requires a vendor; the logo, MIME type and destination are
-            ' never checked.
+            ' Only the 3rd Edition template requires a vendor; the logo, MIME type and
+            ' destination are never checked.
             If Len(txtVendor.Text) = 0 Then
                 MsgBox(listLang.Items(80), MsgBoxStyle.Critical)
                 Exit Sub
