@@ -177,7 +177,7 @@ Public Class frmMain
         On Error Resume Next
 
         Dim termineCmd As Boolean
-        Dim ver1 As Boolean
+        Dim secondEdition As Boolean
         Dim cmd As New Process
 
         cdCrea.Filter = "SIS File|*.sis"
@@ -187,7 +187,7 @@ Public Class frmMain
         If Len(cdCrea.FileName) = 0 Then Exit Sub    'utente ha premuto sul pulsante Annulla
 
         'verifica quale versione usare
-        If NdEditionToolStripMenuItem.Checked = True Then ver1 = True Else ver1 = False
+        If NdEditionToolStripMenuItem.Checked = True Then secondEdition = True Else secondEdition = False
 
         ' The form stays disabled while polling so DoEvents cannot start a second build or change
         ' the text mid-run.
@@ -203,7 +203,7 @@ Public Class frmMain
         ' create.bat uses the fixed names filename.pkg and filename.sis in the working folder, so
         ' the text is saved there under that name first.
         File.WriteAllText(Application.StartupPath & "\" & nomeF & "\" & "filename.pkg", txtPkg.Text)
-        If ver1 = True Then
+        If secondEdition = True Then
             ' Both editions' compilers are written under the same name, makesis.exe, so create.bat
             ' can call "makesis" either way.
             File.WriteAllBytes(Application.StartupPath & "\" & nomeF & "\makesis.exe", My.Resources.makesis2)
@@ -247,7 +247,7 @@ Public Class frmMain
         End If
 
         'vai a firma sis
-        If ver1 = False Then
+        If secondEdition = False Then
             ' Only 3rd Edition offers signing. Choosing Yes returns before Pulitura and
             ' CreaFolder, so the working folder is left as the build left it.
             If MsgBox(listLang.Items(49), MsgBoxStyle.YesNo + MsgBoxStyle.Question) = MsgBoxResult.Yes Then

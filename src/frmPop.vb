@@ -36,24 +36,24 @@ Public Class frmPop
     End Sub
 
     Private Sub cmdAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdAdd.Click
-        Dim [type] As String = ""
+        Dim tipo As String = ""
         ' These codes follow the item order set up in Load, so both lists must be reordered
         ' together.
         If cmbType.SelectedIndex = 0 Then
-            [type] = "TC"
+            tipo = "TC"
         ElseIf cmbType.SelectedIndex = 1 Then
-            [type] = "TS"
+            tipo = "TS"
         ElseIf cmbType.SelectedIndex = 2 Then
-            [type] = "TA"
+            tipo = "TA"
         ElseIf cmbType.SelectedIndex = 3 Then
-            [type] = "TE"
+            tipo = "TE"
         End If
 
         If Len(txtPop.Text) <> 0 Then
             System.IO.File.WriteAllText(Application.StartupPath & "\" & nomeF & "\popup" & nPop & ".txt", txtPop.Text)
             ' Package line for the file just written: with nPop at 0 it is the quoted popup0.txt
             ' path, then - "", FT and the type code.
-            listPop.Items.Add("""" & Application.StartupPath & "\" & nomeF & "\popup" & nPop & ".txt"" - """", FT, " & [type])
+            listPop.Items.Add("""" & Application.StartupPath & "\" & nomeF & "\popup" & nPop & ".txt"" - """", FT, " & tipo)
             listPop.Columns(0).AutoResize(ColumnHeaderAutoResizeStyle.ColumnContent)
             ' nPop only advances after a successful write; removing or clearing entries never
             ' lowers it, so file numbers are not reused here.

@@ -140,12 +140,12 @@ Public Class frmRun
         On Error Resume Next
         Dim tmpText As String = ""
         Dim typeApp As String = ""
-        Dim toAdd As Boolean
+        Dim secondEdition As Boolean
 
         If frmMain.NdEditionToolStripMenuItem.Checked = True Then
-            toAdd = True
+            secondEdition = True
         Else
-            toAdd = False
+            secondEdition = False
         End If
 
 
@@ -154,7 +154,7 @@ Public Class frmRun
         If frmGen.cmbType.SelectedIndex = 0 Then
             typeApp = "TYPE=SA"
         ElseIf frmGen.cmbType.SelectedIndex = 1 Then
-            If toAdd = True Then
+            If secondEdition = True Then
                 typeApp = "IUNICODE, TYPE=SISCONFIG"
             Else
                 typeApp = "IU, TYPE=SP"
@@ -167,7 +167,7 @@ Public Class frmRun
 
         tmpText &= "#{" & Chr(34) & frmGen.txtName.Text & Chr(34) & "}, (" & frmGen.txtUID.Text & "), " & frmGen.txtMaj.Text & ", " & frmGen.txtMin.Text & ", " & frmGen.txtBuild.Text & ", " & typeApp
 
-        If toAdd = True Then
+        If secondEdition = True Then
             tmpText &= vbNewLine
             tmpText &= "(0x101F6F88), 0, 0, 0, {" & Chr(34) & "Series60ProductID" & Chr(34) & "}"
         Else
@@ -177,7 +177,7 @@ Public Class frmRun
 
 
         If frmGen.cmbType.SelectedIndex = 1 Then
-            If toAdd = True Then
+            If secondEdition = True Then
                 tmpText &= vbNewLine
                 tmpText &= "(0x101F8582), 0, 0, 0, {" & Chr(34) & "Series60SkinsSupport" & Chr(34) & "}"
             Else
@@ -190,8 +190,8 @@ Public Class frmRun
 
         tmpText &= vbNewLine
 
-        ' Vendor and logo lines are written only when the menu option is unchecked.
-        If toAdd = True Then
+        ' Vendor and logo lines are written only for 3rd Edition.
+        If secondEdition = True Then
         Else
             tmpText &= ":" & Chr(34) & frmGen.txtVendor.Text & Chr(34)
             tmpText &= vbNewLine

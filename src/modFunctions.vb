@@ -18,7 +18,7 @@ Module modFunctions
 
         Dim arrTesto() As String
 
-        Dim strCountFile As String
+        Dim strOption As String
         Dim arrF() As String
         Dim rr As Integer
 
@@ -75,55 +75,55 @@ Module modFunctions
                     ' example, a line ending in ", ff " gives "FF". With no comma, the whole line
                     ' is taken, and it starts with a quote, so it counts as a file line.
                     arrF = Split(arrTesto(rr), ",")
-                    strCountFile = arrF(arrF.Length - 1)
+                    strOption = arrF(arrF.Length - 1)
 
-                    strCountFile = UCase(Trim(strCountFile))
-                    If strCountFile = "FF" Or strCountFile = "FILE" Or Left(strCountFile, 1) = Chr(34) Then
+                    strOption = UCase(Trim(strOption))
+                    If strOption = "FF" Or strOption = "FILE" Or Left(strOption, 1) = Chr(34) Then
 
                         listTarget.Items.Add(listLang.Items(23) & " " & arrTesto(rr)).ForeColor = Color.BlueViolet
 
 
-                    ElseIf strCountFile = "TC" Or strCountFile = "TEXTCONTINUE" Then
+                    ElseIf strOption = "TC" Or strOption = "TEXTCONTINUE" Then
 
                         listTarget.Items.Add(listLang.Items(24) & " " & listLang.Items(25) & " " & arrTesto(rr)).ForeColor = Color.RoyalBlue
 
-                    ElseIf strCountFile = "TS" Or strCountFile = "TEXTSKIP" Then
+                    ElseIf strOption = "TS" Or strOption = "TEXTSKIP" Then
 
                         listTarget.Items.Add(listLang.Items(24) & " " & listLang.Items(26) & " " & arrTesto(rr)).ForeColor = Color.RoyalBlue
 
 
-                    ElseIf strCountFile = "TA" Or strCountFile = "TEXTABORT" Then
+                    ElseIf strOption = "TA" Or strOption = "TEXTABORT" Then
 
                         listTarget.Items.Add(listLang.Items(24) & " " & listLang.Items(27) & " " & arrTesto(rr)).ForeColor = Color.RoyalBlue
 
 
-                    ElseIf strCountFile = "TE" Or strCountFile = "TEXTEXIT" Then
+                    ElseIf strOption = "TE" Or strOption = "TEXTEXIT" Then
 
                         listTarget.Items.Add(listLang.Items(24) & " " & listLang.Items(28) & " " & arrTesto(rr)).ForeColor = Color.RoyalBlue
 
 
-                    ElseIf strCountFile = "RI" Or strCountFile = "RUNINSTALL" Then
+                    ElseIf strOption = "RI" Or strOption = "RUNINSTALL" Then
 
                         listTarget.Items.Add(listLang.Items(29) & " " & listLang.Items(30) & " " & arrTesto(rr)).ForeColor = Color.Purple
 
-                    ElseIf strCountFile = "RR" Or strCountFile = "RUNREMOVE" Then
+                    ElseIf strOption = "RR" Or strOption = "RUNREMOVE" Then
 
                         listTarget.Items.Add(listLang.Items(29) & " " & listLang.Items(31) & " " & arrTesto(rr)).ForeColor = Color.Purple
 
-                    ElseIf strCountFile = "RB" Or strCountFile = "RUNBOTH" Then
+                    ElseIf strOption = "RB" Or strOption = "RUNBOTH" Then
 
                         listTarget.Items.Add(listLang.Items(29) & " " & listLang.Items(32) & " " & arrTesto(rr)).ForeColor = Color.Purple
 
-                    ElseIf strCountFile = "RW" Or strCountFile = "RUNWAITEND" Then
+                    ElseIf strOption = "RW" Or strOption = "RUNWAITEND" Then
 
                         listTarget.Items.Add(listLang.Items(29) & " " & listLang.Items(33) & " " & arrTesto(rr)).ForeColor = Color.Purple
 
-                    ElseIf strCountFile = "RS" Or strCountFile = "RUNSENDEND" Then
+                    ElseIf strOption = "RS" Or strOption = "RUNSENDEND" Then
 
                         listTarget.Items.Add(listLang.Items(29) & " " & listLang.Items(34) & " " & arrTesto(rr)).ForeColor = Color.Purple
 
 
-                    ElseIf strCountFile = "FN" Or strCountFile = "FILENULL" Then
+                    ElseIf strOption = "FN" Or strOption = "FILENULL" Then
 
                         listTarget.Items.Add(listLang.Items(35) & " " & arrTesto(rr)).ForeColor = Color.DimGray
 
