@@ -32,7 +32,7 @@ Public Class frmPop
         cmbType.Items.Add("TEXTABORT")
         cmbType.Items.Add("TEXTEXIT")
         cmbType.SelectedIndex = 0
-        listPop.Columns.Add(CStr((listLang.Items(85) & ":")), listPop.Width)
+        listPop.Columns.Add(listLang.Items(85) & ":", listPop.Width)
     End Sub
 
     Private Sub cmdAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdAdd.Click
@@ -85,7 +85,7 @@ Public Class frmPop
             Button1.Enabled = False
             Button2.Enabled = False
         End If
-        Me.Text = listLang.Items(24) & " (" & (listPop.Items.Count) & ")"
+        Me.Text = listLang.Items(24) & " (" & listPop.Items.Count & ")"
     End Sub
 
     Private Sub cmdAva_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdAva.Click

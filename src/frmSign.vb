@@ -15,7 +15,6 @@ Public Class frmSign
 
     Private Sub cmdOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdOK.Click
         Dim pr As New Process
-        Dim Cmd As String = ""
 
         Me.Enabled = False
 

@@ -145,17 +145,14 @@ Module modFunctions
     End Sub
 
     Function GetFileName(ByVal FullPath As String) As String
-        Dim nm As String
         ' With no directory separator, InStrRev gives 0 and the whole string is returned.
-        nm = Mid(FullPath, InStrRev(FullPath, IO.Path.DirectorySeparatorChar) + 1)
-        Return nm
+        Return Mid(FullPath, InStrRev(FullPath, IO.Path.DirectorySeparatorChar) + 1)
     End Function
 
     'Rimuove gli spazi dal testo
     Function NoSpace(ByVal Testo As String) As String
         ' Only spaces are removed; tabs are kept.
-        Testo = Replace(Testo, " ", "")
-        Return Testo
+        Return Replace(Testo, " ", "")
     End Function
 
     'Lista files della directory
@@ -179,19 +176,14 @@ Module modFunctions
     'Recupera il path relativo dei files
     Function NoFullPath(ByVal orRoot As String, ByVal dirRoot As String) As String
         ' Every occurrence of dirRoot is removed, not only a leading one.
-        Dim strPat As String = Replace(orRoot, dirRoot, "")
-        Return strPat
+        Return Replace(orRoot, dirRoot, "")
     End Function
 
     'Recupera il contenuto tra apici 
     Function InApici(ByVal Testo As String) As String
-
-        Dim arr() As String
-        arr = Split(Testo, Chr(34))
-        
         ' This is the text between the first two double quotes. It throws when Testo contains no
         ' quote.
-        Return arr(1)
+        Return Split(Testo, Chr(34))(1)
     End Function
 
     'Crea una nuova cartella con nome random (orario)
